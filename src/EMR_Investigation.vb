@@ -85,6 +85,25 @@ Public Class EMR_Investigation
     Protected WithEvents UpdatePanel4 As UpdatePanel
     Protected WithEvents updateProgress1 As UpdateProgress
 
-    Protected Sub Loadtype(ByVal sender As Object, ByVal e As EventArgs)
+    ''' <summary>
+    ''' Lists in grdItemSelection the catalogue rows of the type picked in rbtnlType (value "0", All,
+    ''' keeps every type) whose code, CPT code, description or alias holds the text of txtSearch,
+    ''' ignoring case. Picking a type posts back here, and so does the Search button.
+    ''' </summary>
+    Protected Sub Loadtype(ByVal sender As Object, ByVal e As EventArgs) Handles btnSearch.ServerClick
+        Dim catalogue As New DataSet()
+        catalogue.ReadXmlSchema(Server.MapPath("~/App_Data/Investigations.xsd"))
+        catalogue.ReadXml(Server.MapPath("~/App_Data/Investigations.xml"))
+        Dim items As DataTable = catalogue.Tables("Investigation")
+        Dim found As DataTable = items.Clone()
+        Dim searchFields As String() = {"PdCode", "CPT", "Description", "AliasName"}
+        For Each row As DataRow In items.Rows
+            If (rbtnlType.SelectedValue = "0" OrElse CStr(row("Type")) = rbtnlType.SelectedValue) AndAlso
+                    searchFields.Any(Function(field) CStr(row(field)).IndexOf(txtSearch.Value, StringComparison.OrdinalIgnoreCase) >= 0) Then
+                found.ImportRow(row)
+            End If
+        Next
+        grdItemSelection.DataSource = found
+        grdItemSelection.DataBind()
     End Sub
 End Class
