@@ -45,9 +45,10 @@ http {
 }
 CONF
 fastcgi-mono-server4 /applications=/:"$site" /socket=tcp:127.0.0.1:"$FCGI_PORT" &
-mono_pid=$!
-trap 'kill $mono_pid 2>/dev/null; rm -rf "$run"' EXIT
+pids=$!
+trap 'kill $pids 2>/dev/null; rm -rf "$run"' EXIT
 trap 'exit 0' INT TERM
-echo "Serving http://127.0.0.1:$PORT/EMR/Investigation.aspx"
 nginx -c "$run/nginx.conf" &
+pids="$pids $!"
+echo "Serving http://127.0.0.1:$PORT/EMR/Investigation.aspx"
 wait $!
