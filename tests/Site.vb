@@ -21,9 +21,9 @@ Public Module Site
         Return PostBack(target, New Dictionary(Of String, String) From {{"__EVENTTARGET", target}, {"rbtnlType", value}, {"txtSearch", searchText}})
     End Function
 
-    ''' <summary>Clicks Search with the given text and the type list left at the given value.</summary>
-    Public Function Search(ByVal searchText As String, Optional ByVal typeValue As String = "0") As String
-        Return PostBack("btnSearch", New Dictionary(Of String, String) From {{"rbtnlType", typeValue}, {"txtSearch", searchText}, {"btnSearch", "Search"}})
+    ''' <summary>Clicks Search with the given text and the type list left at All.</summary>
+    Public Function Search(ByVal searchText As String) As String
+        Return PostBack("btnSearch", New Dictionary(Of String, String) From {{"rbtnlType", "0"}, {"txtSearch", searchText}, {"btnSearch", "Search"}})
     End Function
 
     Private Function PostBack(ByVal trigger As String, ByVal fields As Dictionary(Of String, String)) As String
@@ -48,7 +48,7 @@ Public Module Site
 
     ''' <summary>The PdCode of each row that the selection grid lists, in order.</summary>
     Public Function ListedCodes(ByVal response As String) As String()
-        Return Regex.Matches(response, "name=""grdItemSelection\$ctl\d+\$hdnPdCode""[^>]*value=""([^""]*)""").Cast(Of Match)().Select(Function(code) code.Groups(1).Value).ToArray()
+        Return Regex.Matches(response, RowField("hdnPdCode")).Cast(Of Match)().Select(Function(code) code.Groups(1).Value).ToArray()
     End Function
 
     ''' <summary>The markup of the selection grid's row for one PdCode.</summary>
@@ -58,6 +58,11 @@ Public Module Site
 
     ''' <summary>The value of the row's hidden field with the given ID.</summary>
     Public Function HiddenValue(ByVal row As String, ByVal id As String) As String
-        Return Regex.Match(row, "name=""grdItemSelection\$ctl\d+\$" & id & """[^>]*value=""([^""]*)""").Groups(1).Value
+        Return Regex.Match(row, RowField(id)).Groups(1).Value
+    End Function
+
+    ''' <summary>A pattern that captures the value of a selection grid row's hidden field.</summary>
+    Private Function RowField(ByVal id As String) As String
+        Return "name=""grdItemSelection\$ctl\d+\$" & id & """[^>]*value=""([^""]*)"""
     End Function
 End Module
