@@ -24,6 +24,7 @@ ln -sfn /usr/share/javascript/jquery "$site/js"
 run=$(mktemp -d)
 cat > "$run/nginx.conf" <<CONF
 daemon off;
+user $(id -un) $(id -gn);
 pid $run/nginx.pid;
 error_log $run/error.log;
 events {}

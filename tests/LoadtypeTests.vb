@@ -16,6 +16,12 @@ Public Class LoadtypeTests
     End Sub
 
     <Fact>
+    Public Sub PickingATypeAfterASearchThatListedEveryRowRefiltersTheGrid()
+        ' The second postback carries the grid's view state, more than nginx keeps in memory.
+        Assert.Equal({"RAD001", "RAD002", "RAD003"}, ListedCodes(PickType(2, "2", "", after:=Search(""))))
+    End Sub
+
+    <Fact>
     Public Sub ASearchThatMatchesNothingShowsTheHeaderWithNoRows()
         Dim grid As String = Search("no such investigation")
 

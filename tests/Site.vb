@@ -16,19 +16,26 @@ Public Module Site
     End Function
 
     ''' <summary>Picks the type list's item at the given index, as a click on its radio does.</summary>
-    Public Function PickType(ByVal index As Integer, ByVal value As String, ByVal searchText As String) As String
+    Public Function PickType(ByVal index As Integer, ByVal value As String, ByVal searchText As String, Optional ByVal after As String = Nothing) As String
         Dim target As String = "rbtnlType_" & index
-        Return PostBack(target, New Dictionary(Of String, String) From {{"__EVENTTARGET", target}, {"rbtnlType", value}, {"txtSearch", searchText}})
+        Return PostBack(target, New Dictionary(Of String, String) From {{"__EVENTTARGET", target}, {"rbtnlType", value}, {"txtSearch", searchText}}, after)
     End Function
 
     ''' <summary>Clicks Search with the given text and the type list left at All.</summary>
     Public Function Search(ByVal searchText As String) As String
-        Return PostBack("btnSearch", New Dictionary(Of String, String) From {{"rbtnlType", "0"}, {"txtSearch", searchText}, {"btnSearch", "Search"}})
+        Return PostBack("btnSearch", New Dictionary(Of String, String) From {{"rbtnlType", "0"}, {"txtSearch", searchText}, {"btnSearch", "Search"}}, Nothing)
     End Function
 
-    Private Function PostBack(ByVal trigger As String, ByVal fields As Dictionary(Of String, String)) As String
+    ''' <summary>
+    ''' Posts with the hidden fields of a freshly loaded page or, as the browser does for the next
+    ''' postback, with those that an earlier postback's partial-page response (after) returned.
+    ''' </summary>
+    Private Function PostBack(ByVal trigger As String, ByVal fields As Dictionary(Of String, String), ByVal after As String) As String
         Dim form As New Dictionary(Of String, String)
-        For Each hidden As Match In Regex.Matches(GetPage(), "<input type=""hidden"" name=""(__\w+)"" id=""\w+"" value=""([^""]*)""")
+        Dim hiddenFields As MatchCollection = If(after Is Nothing,
+            Regex.Matches(GetPage(), "<input type=""hidden"" name=""(__\w+)"" id=""\w+"" value=""([^""]*)"""),
+            Regex.Matches(after, "\|hiddenField\|(__\w+)\|([^|]*)\|"))
+        For Each hidden As Match In hiddenFields
             form(hidden.Groups(1).Value) = WebUtility.HtmlDecode(hidden.Groups(2).Value)
         Next
         form("ScriptManager1") = "UpdatePanel1|" & trigger
