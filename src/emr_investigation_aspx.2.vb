@@ -83,7 +83,7 @@ Namespace ASP
             ' CommandArgument packs two keys as "PdCode;ItemSlno", for example "1024;2". The row
             ' command handler has to split on ";" in this order. Changing the separator or the
             ' order breaks both buttons.
-            target.CommandArgument = Convert.ToString(dataItemContainer.DataItem("PdCode") + ";" + dataItemContainer.DataItem("ItemSlno"), CultureInfo.CurrentCulture)
+            target.CommandArgument = Convert.ToString(dataItemContainer.DataItem("PdCode") & ";" & dataItemContainer.DataItem("ItemSlno"), CultureInfo.CurrentCulture)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -115,7 +115,7 @@ Namespace ASP
             target.Visible = CBool(IIf(dataItemContainer.DataItem("pgc_OrderChecklist").ToString() = "Y", True, False))
             ' This uses the same "PdCode;ItemSlno" format as the pathology button, so one parser
             ' serves both command names.
-            target.CommandArgument = Convert.ToString(dataItemContainer.DataItem("PdCode") + ";" + dataItemContainer.DataItem("ItemSlno"), CultureInfo.CurrentCulture)
+            target.CommandArgument = Convert.ToString(dataItemContainer.DataItem("PdCode") & ";" & dataItemContainer.DataItem("ItemSlno"), CultureInfo.CurrentCulture)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

@@ -242,7 +242,7 @@ Partial Public Class emr_investigation_aspx
         __ctrl.Attributes("autocomplete") = "off"
         __ctrl.Attributes("style") = "width: 30px; text-align: center;"
         __ctrl.Attributes("onkeypress") = "return numOnly(event);"
-        __ctrl.Attributes("max-length") = "2"
+        __ctrl.Attributes("maxlength") = "2"
 
         Return __ctrl
     End Function
