@@ -27,7 +27,7 @@ Partial Public Class emr_investigation_aspx
         ctrl.Disabled = True
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "              <img src=""../Img/print.png"" />Print [Alt+P]"))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "              <img src=""../Img/print.png"" />Print [Alt+P]"))
 
         Return ctrl
 
@@ -172,7 +172,7 @@ Partial Public Class emr_investigation_aspx
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: center; padding-top: 3%; padding-bottom: 2%; font-size: 12px; font-weight: bold; display: none;")
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
 
         Return ctrl
 
@@ -907,39 +907,39 @@ Partial Public Class emr_investigation_aspx
 
         parser.AddParsedSubObject(btnaddTemplate1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    <div id=""divFooter"" class=""LGBorder"" style=""background-color: #f1f1" & _
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    <div id=""divFooter"" class=""LGBorder"" style=""background-color: #f1f1" & _
                 "f1; padding: 13px; text-align: right; bottom: 1px; width: 100%; position: absolu" & _
-                "te;box-sizing: border-box;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+                "te;box-sizing: border-box;"">" & vbCrLf & "                        "))
 
         Dim btnSavePathRequest1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnSavePathRequest
 
         parser.AddParsedSubObject(btnSavePathRequest1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
         Dim hidProcedureCode1 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidProcedureCode
 
         parser.AddParsedSubObject(hidProcedureCode1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
         Dim hidSerailNo1 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidSerailNo
 
         parser.AddParsedSubObject(hidSerailNo1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
         Dim btnCloseRequest1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnCloseRequest
 
         parser.AddParsedSubObject(btnCloseRequest1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                    "))
 
         Dim btnDSUser1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnDSUser
 
         parser.AddParsedSubObject(btnDSUser1)
 
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    " & vbCrLf & "                "))
 
     End Sub
 
@@ -1031,26 +1031,26 @@ Partial Public Class emr_investigation_aspx
         ctrl.ID = "divAddTemplate"
 
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Create master")
-        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: left;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            padd" & _
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: left;" & vbCrLf & "            padd" & _
     "ing-top: 3%; padding-bottom: 2%; font-size: 12px; font-weight: bold; display: non" & _
     "e;z-index: 101;")
         Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            <div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            Template Descript" & _
-    "ion<br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            <div>" & vbCrLf & "            Template Descript" & _
+    "ion<br />" & vbCrLf & "            "))
 
         Dim txttemplateDesc1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControltxttemplateDesc
 
         __parser.AddParsedSubObject(txttemplateDesc1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & vbCrLf & "                <br /><br />" & vbCrLf & "                "))
 
         Dim chkPrivateTemplate1 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox = Me.__BuildControlchkPrivateTemplate
 
         __parser.AddParsedSubObject(chkPrivateTemplate1)
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("<label for=""chkPrivateTemplate"" style=""margin-left:4px;cursor:pointer;font-we" & _
-                "ight:normal;"">Private Template</label>             " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        "))
+                "ight:normal;"">Private Template</label>             " & vbCrLf & "            </div>" & vbCrLf & "        "))
 
         Return ctrl
 
