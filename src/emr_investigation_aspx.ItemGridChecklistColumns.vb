@@ -30,15 +30,11 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control175(ByVal __ctrl As Control)
-            Dim resultsButton As ImageButton
-            Dim billStatusImage As HtmlImage
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-            resultsButton = __BuildControl__control176()
-            parser.AddParsedSubObject(resultsButton)
+            parser.AddParsedSubObject(__BuildControl__control176())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-            billStatusImage = __BuildControl__control177()
-            parser.AddParsedSubObject(billStatusImage)
+            parser.AddParsedSubObject(__BuildControl__control177())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
         End Sub
 
@@ -293,9 +289,8 @@ Namespace ASP
             DirectCast(txtMannitol, IAttributeAccessor).SetAttribute("maxlength", "2000")
             DirectCast(txtMannitol, IAttributeAccessor).SetAttribute("style", "width: 95%")
             DirectCast(txtMannitol, IAttributeAccessor).SetAttribute("class", "Dictionary ")
-            Dim literal As DataBoundLiteralControl = __BuildControl__control198()
             Dim parser As IParserAccessor = txtMannitol
-            parser.AddParsedSubObject(literal)
+            parser.AddParsedSubObject(__BuildControl__control198())
             Return txtMannitol
         End Function
 
@@ -304,61 +299,39 @@ Namespace ASP
             Dim divraddetails As New HtmlGenericControl("div")
             divraddetails.ID = "divraddetails"
             DirectCast(divraddetails, IAttributeAccessor).SetAttribute("style", "padding: 8px; border: 1px solid #d2cbcb;box-sizing: border-box;")
-            Dim plainYes, oralContrastYes, oralContrastNo As HtmlInputCheckBox
-            Dim oralContrastHidden As HtmlInputHidden
-            Dim mannitolText As HtmlTextArea
-            Dim plainNo As HtmlInputCheckBox
-            Dim plainHidden As HtmlInputHidden
-            Dim ivContrastYes, ivContrastNo As HtmlInputCheckBox
-            Dim ivContrastHidden As HtmlInputHidden
-            Dim rectalContrastYes, rectalContrastNo As HtmlInputCheckBox
-            Dim rectalContrastHidden As HtmlInputHidden
             Dim parser As IParserAccessor = divraddetails
             ' The opening table markup and the first "Plain" row come from the page resource
             ' block, not from inline text. The literals that follow close and open rows, so they
             ' must stay in this order.
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(8866, 337, True))
-            plainYes = __BuildControl__control185()
-            parser.AddParsedSubObject(plainYes)
+            parser.AddParsedSubObject(__BuildControl__control185())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkPlainYes"">Yes</label>" & vbCrLf & "                                                                    "))
-            plainNo = __BuildControl__control186()
-            parser.AddParsedSubObject(plainNo)
+            parser.AddParsedSubObject(__BuildControl__control186())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkPlainNo"">No</label>" & vbCrLf & "                                                                    "))
-            plainHidden = __BuildControl__control187()
-            parser.AddParsedSubObject(plainHidden)
+            parser.AddParsedSubObject(__BuildControl__control187())
             ' This literal closes the Plain row and opens the IV Contrast row. Each Yes, No,
             ' hidden group must sit between one such literal and the next, or the table rows come
             ' out misaligned.
             parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                                                                </tr>" & vbCrLf & "                                                                <tr>" & vbCrLf & "                                                                    <td> IV Contrast</td><td>:</td><td>"))
-            ivContrastYes = __BuildControl__control188()
-            parser.AddParsedSubObject(ivContrastYes)
+            parser.AddParsedSubObject(__BuildControl__control188())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkIVContrastYes"">Yes</label>" & vbCrLf & "                                                                    "))
-            ivContrastNo = __BuildControl__control189()
-            parser.AddParsedSubObject(ivContrastNo)
+            parser.AddParsedSubObject(__BuildControl__control189())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkIVContrastNo"">No</label>" & vbCrLf & "                                                                    "))
-            ivContrastHidden = __BuildControl__control190()
-            parser.AddParsedSubObject(ivContrastHidden)
+            parser.AddParsedSubObject(__BuildControl__control190())
             parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                                                                </tr>" & vbCrLf & "                                                                <tr>" & vbCrLf & "                                                                    <td> Rectal Contrast</td><td>:</td><td>"))
-            rectalContrastYes = __BuildControl__control191()
-            parser.AddParsedSubObject(rectalContrastYes)
+            parser.AddParsedSubObject(__BuildControl__control191())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkRectalContrastYes"">Yes</label>" & vbCrLf & "                                                                    "))
-            rectalContrastNo = __BuildControl__control192()
-            parser.AddParsedSubObject(rectalContrastNo)
+            parser.AddParsedSubObject(__BuildControl__control192())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkRectalContrastNo"">No</label>" & vbCrLf & "                                                                    "))
-            rectalContrastHidden = __BuildControl__control193()
-            parser.AddParsedSubObject(rectalContrastHidden)
+            parser.AddParsedSubObject(__BuildControl__control193())
             parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                                                                </tr>" & vbCrLf & "                                                                <tr>" & vbCrLf & "                                                                    <td> Oral Contrast</td><td>:</td><td>"))
-            oralContrastYes = __BuildControl__control194()
-            parser.AddParsedSubObject(oralContrastYes)
+            parser.AddParsedSubObject(__BuildControl__control194())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkOralContrastYes"">Yes</label>" & vbCrLf & "                                                                    "))
-            oralContrastNo = __BuildControl__control195()
-            parser.AddParsedSubObject(oralContrastNo)
+            parser.AddParsedSubObject(__BuildControl__control195())
             parser.AddParsedSubObject(New LiteralControl("<label for=""chkOralContrastNo"">No</label>" & vbCrLf & "                                                                    "))
-            oralContrastHidden = __BuildControl__control196()
-            parser.AddParsedSubObject(oralContrastHidden)
+            parser.AddParsedSubObject(__BuildControl__control196())
             parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                                                                </tr>" & vbCrLf & "                                                                <tr>" & vbCrLf & "                                                                    <td> Mannitol</td> <td>:</td> <td>"))
-            mannitolText = __BuildControl__control197()
-            parser.AddParsedSubObject(mannitolText)
+            parser.AddParsedSubObject(__BuildControl__control197())
             ' This closes the last row and the table opened by the resource literal above. Adding
             ' a checklist row means inserting its literals before this one.
             parser.AddParsedSubObject(New LiteralControl("</td>" & vbCrLf & "                                                                </tr>" & vbCrLf & "                " & vbCrLf & "                                                                </table>" & vbCrLf & "                                                            "))
@@ -402,45 +375,34 @@ Namespace ASP
             ' can be shown without a postback.
             DirectCast(divRadChecklist, IAttributeAccessor).SetAttribute("style", "display:none; z-index: 1000;")
             DirectCast(divRadChecklist, IAttributeAccessor).SetAttribute("class", "divRadChecklist LGBorder ")
-            Dim headingDiv, detailsDiv As HtmlGenericControl
-            Dim clearButton, okButton As HtmlInputButton
             Dim parser As IParserAccessor = divRadChecklist
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                            "))
-            headingDiv = __BuildControl__control183()
-            parser.AddParsedSubObject(headingDiv)
+            parser.AddParsedSubObject(__BuildControl__control183())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                            "))
-            detailsDiv = __BuildControl__control184()
-            parser.AddParsedSubObject(detailsDiv)
+            parser.AddParsedSubObject(__BuildControl__control184())
             ' The markup between the details block and the buttons comes from the resource block.
             ' It has to stay between the details div and the Clear button.
             parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(9203, 303, True))
-            clearButton = __BuildControl__control199()
-            parser.AddParsedSubObject(clearButton)
+            parser.AddParsedSubObject(__BuildControl__control199())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                                "))
-            okButton = __BuildControl__control200()
-            parser.AddParsedSubObject(okButton)
+            parser.AddParsedSubObject(__BuildControl__control200())
             parser.AddParsedSubObject(New LiteralControl("                        " & vbCrLf & "                                                                " & vbCrLf & "                                                            </div>" & vbCrLf & "                                                        "))
             Return divRadChecklist
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control179(ByVal __ctrl As Control)
-            Dim pathRequestButton, radChecklistButton As ImageButton
-            Dim radChecklistDiv As HtmlGenericControl
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
             ' Order matters for layout: pathology button, checklist button, then the hidden
             ' checklist panel that belongs to this row.
-            pathRequestButton = __BuildControl__control180()
-            parser.AddParsedSubObject(pathRequestButton)
+            parser.AddParsedSubObject(__BuildControl__control180())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-            radChecklistButton = __BuildControl__control181()
-            parser.AddParsedSubObject(radChecklistButton)
+            parser.AddParsedSubObject(__BuildControl__control181())
             parser.AddParsedSubObject(New LiteralControl("   " & vbCrLf & "                                                        "))
             ' The panel is created inside the item template, so each row owns a separate instance.
             ' The row's naming container keeps the repeated IDs unique on the client.
-            radChecklistDiv = __BuildControl__control182()
-            parser.AddParsedSubObject(radChecklistDiv)
+            parser.AddParsedSubObject(__BuildControl__control182())
             parser.AddParsedSubObject(New LiteralControl("     " & vbCrLf & "                                                "))
         End Sub
 

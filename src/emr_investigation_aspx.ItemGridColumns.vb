@@ -9,55 +9,45 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control115() As HtmlImage
-        Dim result As HtmlImage
         Dim img As New HtmlImage()
         img.TemplateControl = Me
         img.ID = "imgApproval"
         CType(img, IAttributeAccessor).SetAttribute("style", "float: left")
-        result = img
-        Return result
+        Return img
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control114(ByVal __ctrl As Control)
-        Dim img As HtmlImage
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        img = __BuildControl__control115()
-        parser.AddParsedSubObject(img)
+        parser.AddParsedSubObject(__BuildControl__control115())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control113() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control114), Nothing)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = ""
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(150.0R, UnitType.Pixel)
-        itemStyle.Width = width
-        result = field
-        Return result
+        field.ItemStyle.Width = New Unit(150.0R, UnitType.Pixel)
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control119() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         ' One static and one bound slot: the newline and indent come first, then the serial
         ' number.
         Dim literal As New DataBoundLiteralControl(1, 1)
         literal.SetStaticString(0, vbCrLf & "                                                        ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control119
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control119(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(CObj(literal.BindingContainer), IDataItemContainer)
+        container = CType(literal.BindingContainer, IDataItemContainer)
         ' DataItemIndex counts from zero, so the first bound row shows 1. It follows the position
         ' of the item in the bound data, not the count of rendered rows.
         literal.SetDataBoundString(0, Convert.ToString(container.DataItemIndex + 1, CultureInfo.CurrentCulture))
@@ -65,81 +55,67 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control118() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim label As New HtmlGenericControl("label")
         label.TemplateControl = Me
         label.ID = "lblSerial"
         CType(label, IAttributeAccessor).SetAttribute("style", "padding-left: 4px;")
-        Dim literal As DataBoundLiteralControl = __BuildControl__control119()
         Dim parser As IParserAccessor = label
-        parser.AddParsedSubObject(literal)
-        result = label
-        Return result
+        parser.AddParsedSubObject(__BuildControl__control119())
+        Return label
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control117(ByVal __ctrl As Control)
-        Dim label As HtmlGenericControl
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        label = __BuildControl__control118()
-        parser.AddParsedSubObject(label)
+        parser.AddParsedSubObject(__BuildControl__control118())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    " & vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control116() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control117), Nothing)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = "Sl#"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(3.0R, UnitType.Percentage)
-        itemStyle.Width = width
-        result = field
-        Return result
+        field.ItemStyle.Width = New Unit(3.0R, UnitType.Percentage)
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control123() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                                        ")
         literal.SetStaticString(1, vbCrLf & "                                                    ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control123
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control123(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(CObj(literal.BindingContainer), IDataItemContainer)
+        container = CType(literal.BindingContainer, IDataItemContainer)
         literal.SetDataBoundString(0, Convert.ToString(container.DataItem("Description"), CultureInfo.CurrentCulture))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control122() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim div As New HtmlGenericControl("div")
         div.TemplateControl = Me
         ' overflow hidden with ellipsis cuts long descriptions at 90% of the cell. The title set
         ' in __DataBinding__control122 shows the full text on hover.
         CType(div, IAttributeAccessor).SetAttribute("style", "text-overflow: ellipsis; overflow: hidden; float: left;width:90%;")
         div.ID = "divItem"
-        Dim literal As DataBoundLiteralControl = __BuildControl__control123()
         Dim parser As IParserAccessor = div
-        parser.AddParsedSubObject(literal)
+        parser.AddParsedSubObject(__BuildControl__control123())
         AddHandler div.DataBinding, AddressOf __DataBinding__control122
-        result = div
-        Return result
+        Return div
     End Function
 
     Public Sub __DataBinding__control122(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim div As HtmlGenericControl = CType(sender, HtmlGenericControl)
-        container = CType(CObj(div.BindingContainer), IDataItemContainer)
+        container = CType(div.BindingContainer, IDataItemContainer)
         ' IIf always evaluates both branches, so the duration text is built even when it is thrown
         ' away. The title holds the whole trimmed description because the div clips it. For
         ' Description "CBC " and TestDuration "2 hrs" it reads "CBC - Test Duration : 2 hrs". A
@@ -149,7 +125,6 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control124() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         ' Four static and three bound slots alternate, starting and ending with static text:
         ' static 0, src, static 1, data-pdcode, static 2, style, static 3. Adding or removing a
         ' bound value means changing both counts here and the indexes in __DataBind__control124.
@@ -160,14 +135,13 @@ Partial Class emr_investigation_aspx
         literal.SetStaticString(2, "'" & vbCrLf & "                                                             style='")
         literal.SetStaticString(3, "' />" & vbCrLf & "                                                    ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control124
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control124(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(CObj(literal.BindingContainer), IDataItemContainer)
+        container = CType(literal.BindingContainer, IDataItemContainer)
         ' This src and the style in slot 2 both test testGroup = "Y". Keep the two tests the same,
         ' or a row could show the group icon hidden or the placeholder visible.
         literal.SetDataBoundString(0, Convert.ToString(IIf(container.DataItem("testGroup") = "Y", "../Img/group.png", "../Img/NoImage16.png"), CultureInfo.CurrentCulture))
@@ -181,20 +155,18 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control125() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidden.TemplateControl = Me
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         hidden.ID = "txtPdCode"
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control125
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control125(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-        container = CType(CObj(hidden.BindingContainer), IDataItemContainer)
+        container = CType(hidden.BindingContainer, IDataItemContainer)
         ' A DBNull PdCode becomes an empty string, so the hidden field posts back empty for that
         ' row.
         hidden.Value = Convert.ToString(container.DataItem("PdCode"), CultureInfo.CurrentCulture)
@@ -202,137 +174,106 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control121(ByVal __ctrl As Control)
-        Dim div As HtmlGenericControl
-        Dim literal As DataBoundLiteralControl
-        Dim hidden As HtmlInputHidden
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        div = __BuildControl__control122()
-        parser.AddParsedSubObject(div)
-        literal = __BuildControl__control124()
-        parser.AddParsedSubObject(literal)
-        hidden = __BuildControl__control125()
-        parser.AddParsedSubObject(hidden)
+        parser.AddParsedSubObject(__BuildControl__control122())
+        parser.AddParsedSubObject(__BuildControl__control124())
+        parser.AddParsedSubObject(__BuildControl__control125())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control120() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control121), Nothing)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = "Description"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(30.0R, UnitType.Percentage)
-        itemStyle.Width = width
-        result = field
-        Return result
+        field.ItemStyle.Width = New Unit(30.0R, UnitType.Percentage)
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control126() As BoundField
-        Dim result As BoundField
         Dim field As New BoundField()
         field.DataField = "Description"
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = "Description"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(50.0R, UnitType.Percentage)
-        itemStyle.Width = width
+        field.ItemStyle.Width = New Unit(50.0R, UnitType.Percentage)
         ' Hidden columns still take a cell in each row, so the cell indexes of later columns count
         ' this one.
         field.Visible = False
-        result = field
-        Return result
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control129() As Label
-        Dim result As Label
         Dim lbl As New Label()
         lbl.TemplateControl = Me
         lbl.ApplyStyleSheetSkin(Me)
         lbl.ID = "lblCPT"
         AddHandler lbl.DataBinding, AddressOf __DataBinding__control129
-        result = lbl
-        Return result
+        Return lbl
     End Function
 
     Public Sub __DataBinding__control129(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim lbl As Label = CType(sender, Label)
-        container = CType(CObj(lbl.BindingContainer), IDataItemContainer)
+        container = CType(lbl.BindingContainer, IDataItemContainer)
         lbl.Text = Convert.ToString(container.DataItem("CPT"), CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control130() As HtmlInputHidden
-        Dim result As HtmlInputHidden
         Dim hidden As New HtmlInputHidden()
         hidden.TemplateControl = Me
         hidden.ID = "hidCPT"
         CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
         AddHandler hidden.DataBinding, AddressOf __DataBinding__control130
-        result = hidden
-        Return result
+        Return hidden
     End Function
 
     Public Sub __DataBinding__control130(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-        container = CType(CObj(hidden.BindingContainer), IDataItemContainer)
+        container = CType(hidden.BindingContainer, IDataItemContainer)
         ' A Label's text is not posted with the form, so this hidden copy sends the CPT back.
         hidden.Value = Convert.ToString(container.DataItem("CPT"), CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control128(ByVal __ctrl As Control)
-        Dim lbl As Label
-        Dim hidden As HtmlInputHidden
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        lbl = __BuildControl__control129()
-        parser.AddParsedSubObject(lbl)
+        parser.AddParsedSubObject(__BuildControl__control129())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        hidden = __BuildControl__control130()
-        parser.AddParsedSubObject(hidden)
+        parser.AddParsedSubObject(__BuildControl__control130())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control127() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control128), Nothing)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = "CPT Code"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(10.0R, UnitType.Percentage)
-        itemStyle.Width = width
-        result = field
-        Return result
+        field.ItemStyle.Width = New Unit(10.0R, UnitType.Percentage)
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control131() As BoundField
-        Dim result As BoundField
         Dim field As New BoundField()
         field.DataField = "Outlet"
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
         field.HeaderText = "Outlet"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(13.0R, UnitType.Percentage)
-        itemStyle.Width = width
+        field.ItemStyle.Width = New Unit(13.0R, UnitType.Percentage)
         ' Hidden like the Description column, it still takes a cell index in each row.
         field.Visible = False
-        result = field
-        Return result
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control134() As Button
-        Dim result As Button
         Dim btn As New Button()
         btn.TemplateControl = Me
         btn.ApplyStyleSheetSkin(Me)
@@ -343,13 +284,11 @@ Partial Class emr_investigation_aspx
         ' A Button inside a grid template bubbles its command to the grid, where this name marks a
         ' quantity change.
         btn.CommandName = "QtyChange"
-        result = btn
-        Return result
+        Return btn
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control135() As HtmlInputText
-        Dim result As HtmlInputText
         Dim txt As New HtmlInputText()
         txt.TemplateControl = Me
         CType(txt, IAttributeAccessor).SetAttribute("type", "text")
@@ -362,14 +301,13 @@ Partial Class emr_investigation_aspx
         CType(txt, IAttributeAccessor).SetAttribute("style", "width:30px; text-align: center")
         CType(txt, IAttributeAccessor).SetAttribute("onkeypress", "return numOnly(event);")
         AddHandler txt.DataBinding, AddressOf __DataBinding__control135
-        result = txt
-        Return result
+        Return txt
     End Function
 
     Public Sub __DataBinding__control135(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim txt As HtmlInputText = CType(sender, HtmlInputText)
-        container = CType(CObj(txt.BindingContainer), IDataItemContainer)
+        container = CType(txt.BindingContainer, IDataItemContainer)
         ' Convert.ToString turns a DBNull Qty into an empty string, so the box shows blank instead
         ' of failing.
         txt.Value = Convert.ToString(container.DataItem("Qty"), CultureInfo.CurrentCulture)
@@ -377,37 +315,28 @@ Partial Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control133(ByVal __ctrl As Control)
-        Dim btn As Button
-        Dim txt As HtmlInputText
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        btn = __BuildControl__control134()
-        parser.AddParsedSubObject(btn)
+        parser.AddParsedSubObject(__BuildControl__control134())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        txt = __BuildControl__control135()
-        parser.AddParsedSubObject(txt)
+        parser.AddParsedSubObject(__BuildControl__control135())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control132() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         ' No extract method is passed, so two-way binding does not pull the typed quantity out of
         ' txtQty. It has to be read from the row's controls.
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control133), Nothing)
         field.HeaderText = "Qty"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(30.0R, UnitType.Pixel)
-        itemStyle.Width = width
+        field.ItemStyle.Width = New Unit(30.0R, UnitType.Pixel)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Center
-        result = field
-        Return result
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control138() As Button
-        Dim result As Button
         Dim btn As New Button()
         btn.TemplateControl = Me
         btn.ApplyStyleSheetSkin(Me)
@@ -416,13 +345,11 @@ Partial Class emr_investigation_aspx
         ' unlike btnhidQtyChange. display:none hides it but still renders it, so script can click
         ' it.
         CType(btn, IAttributeAccessor).SetAttribute("Style", "display: none;")
-        result = btn
-        Return result
+        Return btn
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control139() As HtmlInputText
-        Dim result As HtmlInputText
         Dim txt As New HtmlInputText()
         txt.TemplateControl = Me
         CType(txt, IAttributeAccessor).SetAttribute("type", "text")
@@ -434,62 +361,51 @@ Partial Class emr_investigation_aspx
         CType(txt, IAttributeAccessor).SetAttribute("style", "width: 30px; text-align: center")
         CType(txt, IAttributeAccessor).SetAttribute("onkeypress", "return numCommaOnly(event);")
         AddHandler txt.DataBinding, AddressOf __DataBinding__control139
-        result = txt
-        Return result
+        Return txt
     End Function
 
     Public Sub __DataBinding__control139(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim txt As HtmlInputText = CType(sender, HtmlInputText)
-        container = CType(CObj(txt.BindingContainer), IDataItemContainer)
+        container = CType(txt.BindingContainer, IDataItemContainer)
         txt.Value = Convert.ToString(container.DataItem("Tooth"), CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control137(ByVal __ctrl As Control)
-        Dim btn As Button
-        Dim txt As HtmlInputText
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        btn = __BuildControl__control138()
-        parser.AddParsedSubObject(btn)
+        parser.AddParsedSubObject(__BuildControl__control138())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
-        txt = __BuildControl__control139()
-        parser.AddParsedSubObject(txt)
+        parser.AddParsedSubObject(__BuildControl__control139())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control136() As TemplateField
-        Dim result As TemplateField
         Dim field As New TemplateField()
         ' No extract method is passed, so the tooth entry in txtTooth is not pulled out by two-way
         ' binding. It has to be read from the row's controls.
         field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control137), Nothing)
         field.HeaderText = "Tooth #"
-        Dim itemStyle As TableItemStyle = field.ItemStyle
-        Dim width As New Unit(30.0R, UnitType.Pixel)
-        itemStyle.Width = width
+        field.ItemStyle.Width = New Unit(30.0R, UnitType.Pixel)
         field.HeaderStyle.HorizontalAlign = HorizontalAlign.Center
-        result = field
-        Return result
+        Return field
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control143() As DataBoundLiteralControl
-        Dim result As DataBoundLiteralControl
         Dim literal As New DataBoundLiteralControl(2, 1)
         literal.SetStaticString(0, vbCrLf & "                                                             ")
         literal.SetStaticString(1, vbCrLf & "                                                                                                            ")
         AddHandler literal.DataBinding, AddressOf __DataBind__control143
-        result = literal
-        Return result
+        Return literal
     End Function
 
     Public Sub __DataBind__control143(ByVal sender As Object, ByVal e As EventArgs)
         Dim container As IDataItemContainer
         Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-        container = CType(CObj(literal.BindingContainer), IDataItemContainer)
+        container = CType(literal.BindingContainer, IDataItemContainer)
         ' The number of decimals is read from hdnDecimalVal each time a row binds, and CInt throws
         ' if that field holds an empty or non-numeric value. TriState.False turns off digit
         ' grouping, so a Rate of 12345.5 with a value of "2" shows as "12345.50", not "12,345.50".

@@ -76,16 +76,12 @@ Partial Public Class emr_investigation_aspx
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim label1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        label1 = Me.__BuildControl__control142
-        __parser.AddParsedSubObject(label1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control142)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                     "))
 
-        Dim input As Global.System.Web.UI.HtmlControls.HtmlInputText
-        input = Me.__BuildControl__control144
-        __parser.AddParsedSubObject(input)
+        __parser.AddParsedSubObject(Me.__BuildControl__control144)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                "))
@@ -439,58 +435,42 @@ Partial Public Class emr_investigation_aspx
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim img As Global.System.Web.UI.HtmlControls.HtmlImage
-        img = Me.__BuildControl__control148
-        __parser.AddParsedSubObject(img)
+        __parser.AddParsedSubObject(Me.__BuildControl__control148)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim ImageButton1 As Global.System.Web.UI.WebControls.ImageButton
-        ImageButton1 = Me.__BuildControl__control149
-        __parser.AddParsedSubObject(ImageButton1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control149)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim input As Global.System.Web.UI.HtmlControls.HtmlInputText
-        input = Me.__BuildControl__control150
-        __parser.AddParsedSubObject(input)
+        __parser.AddParsedSubObject(Me.__BuildControl__control150)
 
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(5854, 1389, True))
 
-        Dim input1 As Global.System.Web.UI.HtmlControls.HtmlInputText
-        input1 = Me.__BuildControl__control151
-        __parser.AddParsedSubObject(input1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control151)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                            "))
 
-        Dim select1 As Global.System.Web.UI.HtmlControls.HtmlSelect
-        select1 = Me.__BuildControl__control152
-        __parser.AddParsedSubObject(select1)
+        __parser.AddParsedSubObject(Me.__BuildControl__control152)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                            </td>" & _
                     vbCrLf & "                                                            <td>" & _
                     vbCrLf & "                                                            "))
 
-        Dim input2 As Global.System.Web.UI.HtmlControls.HtmlInputText
-        input2 = Me.__BuildControl__control157
-        __parser.AddParsedSubObject(input2)
+        __parser.AddParsedSubObject(Me.__BuildControl__control157)
 
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7243, 507, True))
 
-        Dim input3 As Global.System.Web.UI.HtmlControls.HtmlInputButton
-        input3 = Me.__BuildControl__control158
-        __parser.AddParsedSubObject(input3)
+        __parser.AddParsedSubObject(Me.__BuildControl__control158)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                                "))
 
-        Dim input4 As Global.System.Web.UI.HtmlControls.HtmlInputButton
-        input4 = Me.__BuildControl__control159
-        __parser.AddParsedSubObject(input4)
+        __parser.AddParsedSubObject(Me.__BuildControl__control159)
 
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(7750, 272, True))
     End Sub
@@ -589,9 +569,7 @@ Partial Public Class emr_investigation_aspx
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim textarea As Global.System.Web.UI.HtmlControls.HtmlTextArea
-        textarea = Me.__BuildControl__control162
-        __parser.AddParsedSubObject(textarea)
+        __parser.AddParsedSubObject(Me.__BuildControl__control162)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                "))
@@ -654,9 +632,7 @@ Partial Public Class emr_investigation_aspx
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim input As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox
-        input = Me.__BuildControl__control166
-        __parser.AddParsedSubObject(input)
+        __parser.AddParsedSubObject(Me.__BuildControl__control166)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                "))
@@ -732,15 +708,9 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control170(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
 
-        Dim listitem As Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Add(Me.__BuildControl__control171)
 
-        listitem = Me.__BuildControl__control171
-
-        __ctrl.Add(listitem)
-
-        listitem = Me.__BuildControl__control172
-
-        __ctrl.Add(listitem)
+        __ctrl.Add(Me.__BuildControl__control172)
 
     End Sub
 
@@ -812,16 +782,12 @@ Partial Public Class emr_investigation_aspx
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim dropdownlist As Global.System.Web.UI.WebControls.DropDownList
-        dropdownlist = Me.__BuildControl__control169
-        __parser.AddParsedSubObject(dropdownlist)
+        __parser.AddParsedSubObject(Me.__BuildControl__control169)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                    "))
 
-        Dim input As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-        input = Me.__BuildControl__control173
-        __parser.AddParsedSubObject(input)
+        __parser.AddParsedSubObject(Me.__BuildControl__control173)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl( _
                     vbCrLf & "                                                "))

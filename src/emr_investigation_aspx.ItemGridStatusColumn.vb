@@ -470,7 +470,7 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control70(ByVal __ctrl As System.Web.UI.Control)
 
-        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                                    "))
 

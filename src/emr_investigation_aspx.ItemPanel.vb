@@ -336,11 +336,9 @@ Partial Public Class emr_investigation_aspx
         selectList.TemplateControl = Me
         selectList.Name = "select"
         selectList.ID = "dpSelect"
-        Dim lowItem As ListItem = __BuildControl__control201()
         Dim parser As IParserAccessor = selectList
-        parser.AddParsedSubObject(lowItem)
-        Dim highItem As ListItem = __BuildControl__control202()
-        parser.AddParsedSubObject(highItem)
+        parser.AddParsedSubObject(__BuildControl__control201())
+        parser.AddParsedSubObject(__BuildControl__control202())
         Return selectList
     End Function
 

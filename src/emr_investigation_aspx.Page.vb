@@ -11,126 +11,77 @@ Partial Public Class emr_investigation_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLaboratory() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim laboratoryForm As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
         Laboratory = laboratoryForm
         laboratoryForm.ID = "Laboratory"
-        Dim scriptManager1Ctrl As System.Web.UI.ScriptManager
-        Dim hdnExtLabRequestCtrl, hdnDigitalPrintCtrl, hdnDraftCtrl, hdnPrevDraftCtrl As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim updatePanel2Ctrl As System.Web.UI.UpdatePanel
-        Dim capMaxcreditLimitCtrl As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim lblMaxCreditLimitCtrl, lblProCountCtrl As System.Web.UI.WebControls.Label
-        Dim hdnProCountCtrl As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim btnCeedCtrl As System.Web.UI.HtmlControls.HtmlButton
-        Dim updateProgress1Ctrl As System.Web.UI.UpdateProgress
-        Dim btnEmailReqCtrl, btnShowPrintCtrl As System.Web.UI.HtmlControls.HtmlButton
-        Dim btSaveCtrl, btCanceleAuthCtrl As System.Web.UI.WebControls.Button
-        Dim confirmValueCtrl, hdnprocdateCtrl, hdnToothNoEntryCtrl As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim divconfirmInsFileCtrl As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim updatePanel4Ctrl As System.Web.UI.UpdatePanel
-        Dim divAddTemplateCtrl, lblTitleCtrl As System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim hdnActualRateCtrl As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim updatePanel1Ctrl As System.Web.UI.UpdatePanel
-        Dim hidProdescCtrl, hidValidationMessageCtrl, hidSlnoCtrl, hdnDecimalValCtrl As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim parser As System.Web.UI.IParserAccessor = laboratoryForm
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        "))
-        scriptManager1Ctrl = __BuildControlScriptManager1()
-        parser.AddParsedSubObject(scriptManager1Ctrl)
+        parser.AddParsedSubObject(__BuildControlScriptManager1())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        "))
-        updateProgress1Ctrl = __BuildControlupdateProgress1()
-        parser.AddParsedSubObject(updateProgress1Ctrl)
+        parser.AddParsedSubObject(__BuildControlupdateProgress1())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(24287, 5642, True))
-        lblTitleCtrl = __BuildControllblTitle()
-        parser.AddParsedSubObject(lblTitleCtrl)
+        parser.AddParsedSubObject(__BuildControllblTitle())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(29929, 698, True))
-        hdnActualRateCtrl = __BuildControlhdnActualRate()
-        parser.AddParsedSubObject(hdnActualRateCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnActualRate())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
-        updatePanel1Ctrl = __BuildControlUpdatePanel1()
-        parser.AddParsedSubObject(updatePanel1Ctrl)
+        parser.AddParsedSubObject(__BuildControlUpdatePanel1())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                </div>" & vbCrLf & "            </div>" & vbCrLf & "           " & vbCrLf & "            "))
-        hidProdescCtrl = __BuildControlhidProdesc()
-        parser.AddParsedSubObject(hidProdescCtrl)
+        parser.AddParsedSubObject(__BuildControlhidProdesc())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hidValidationMessageCtrl = __BuildControlhidValidationMessage()
-        parser.AddParsedSubObject(hidValidationMessageCtrl)
+        parser.AddParsedSubObject(__BuildControlhidValidationMessage())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hidSlnoCtrl = __BuildControlhidSlno()
-        parser.AddParsedSubObject(hidSlnoCtrl)
+        parser.AddParsedSubObject(__BuildControlhidSlno())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnDecimalValCtrl = __BuildControlhdnDecimalVal()
-        parser.AddParsedSubObject(hdnDecimalValCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnDecimalVal())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnExtLabRequestCtrl = __BuildControlhdnExtLabRequest()
-        parser.AddParsedSubObject(hdnExtLabRequestCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnExtLabRequest())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnDigitalPrintCtrl = __BuildControlhdnDigitalPrint()
-        parser.AddParsedSubObject(hdnDigitalPrintCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnDigitalPrint())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnDraftCtrl = __BuildControlhdnDraft()
-        parser.AddParsedSubObject(hdnDraftCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnDraft())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnPrevDraftCtrl = __BuildControlhdnPrevDraft()
-        parser.AddParsedSubObject(hdnPrevDraftCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnPrevDraft())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        updatePanel2Ctrl = __BuildControlUpdatePanel2()
-        parser.AddParsedSubObject(updatePanel2Ctrl)
+        parser.AddParsedSubObject(__BuildControlUpdatePanel2())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(30627, 374, True))
-        capMaxcreditLimitCtrl = __BuildControlcapMaxcreditLimit()
-        parser.AddParsedSubObject(capMaxcreditLimitCtrl)
+        parser.AddParsedSubObject(__BuildControlcapMaxcreditLimit())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
-        lblMaxCreditLimitCtrl = __BuildControllblMaxCreditLimit()
-        parser.AddParsedSubObject(lblMaxCreditLimitCtrl)
+        parser.AddParsedSubObject(__BuildControllblMaxCreditLimit())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(31001, 320, True))
-        lblProCountCtrl = __BuildControllblProCount()
-        parser.AddParsedSubObject(lblProCountCtrl)
+        parser.AddParsedSubObject(__BuildControllblProCount())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                "))
-        hdnProCountCtrl = __BuildControlhdnProCount()
-        parser.AddParsedSubObject(hdnProCountCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnProCount())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            </div>" & vbCrLf & "            "))
-        btnCeedCtrl = __BuildControlbtnCeed()
-        parser.AddParsedSubObject(btnCeedCtrl)
+        parser.AddParsedSubObject(__BuildControlbtnCeed())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        btnEmailReqCtrl = __BuildControlbtnEmailReq()
-        parser.AddParsedSubObject(btnEmailReqCtrl)
+        parser.AddParsedSubObject(__BuildControlbtnEmailReq())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "             "))
-        btnShowPrintCtrl = __BuildControlbtnShowPrint()
-        parser.AddParsedSubObject(btnShowPrintCtrl)
+        parser.AddParsedSubObject(__BuildControlbtnShowPrint())
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(31321, 426, True))
-        btSaveCtrl = __BuildControlbtSave()
-        parser.AddParsedSubObject(btSaveCtrl)
+        parser.AddParsedSubObject(__BuildControlbtSave())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        btCanceleAuthCtrl = __BuildControlbtCanceleAuth()
-        parser.AddParsedSubObject(btCanceleAuthCtrl)
+        parser.AddParsedSubObject(__BuildControlbtCanceleAuth())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            <div id=""divconfirmation"" title=""Confirmation"" style=""width: 20%; text-align: left; padding-top: 0%; padding-bottom: 2%; font-size: 12px; font-weight: bold; margin-top: 0px; display: none;"">" & vbCrLf & "            </div>" & vbCrLf & "            "))
-        confirmValueCtrl = __BuildControlconfirm_value()
-        parser.AddParsedSubObject(confirmValueCtrl)
+        parser.AddParsedSubObject(__BuildControlconfirm_value())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
-        hdnprocdateCtrl = __BuildControlhdnprocdate()
-        parser.AddParsedSubObject(hdnprocdateCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnprocdate())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & vbCrLf & "            "))
-        hdnToothNoEntryCtrl = __BuildControlhdnToothNoEntry()
-        parser.AddParsedSubObject(hdnToothNoEntryCtrl)
+        parser.AddParsedSubObject(__BuildControlhdnToothNoEntry())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            <input type=""button"" class=""editbtn NewButton"" style=""padding: 1px; display: none;""" & vbCrLf & "                id=""Btnedit"" />" & vbCrLf & "            "))
-        divconfirmInsFileCtrl = __BuildControldivconfirmInsFile()
-        parser.AddParsedSubObject(divconfirmInsFileCtrl)
+        parser.AddParsedSubObject(__BuildControldivconfirmInsFile())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & "        <div id=""divOverlayAdvice"" class=""ui-widget-overlay ui-front"" style=""display: none;"">" & vbCrLf & "        </div>" & vbCrLf & "        <div id=""divPathologyExam"" style=""display: none; z-index: 1000;"" class=""LGBorder "">" & vbCrLf & "            "))
-        updatePanel4Ctrl = __BuildControlUpdatePanel4()
-        parser.AddParsedSubObject(updatePanel4Ctrl)
+        parser.AddParsedSubObject(__BuildControlUpdatePanel4())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & "        "))
-        divAddTemplateCtrl = __BuildControldivAddTemplate()
-        parser.AddParsedSubObject(divAddTemplateCtrl)
+        parser.AddParsedSubObject(__BuildControldivAddTemplate())
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "    "))
-        result = laboratoryForm
-        Return result
+        Return laboratoryForm
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControlTree(ByVal __ctrl As emr_investigation_aspx)
         InitializeCulture()
-        Dim laboratoryForm As System.Web.UI.HtmlControls.HtmlForm = __BuildControlLaboratory()
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
-        parser.AddParsedSubObject(laboratoryForm)
+        parser.AddParsedSubObject(__BuildControlLaboratory())
         __ctrl.SetRenderMethodDelegate(New System.Web.UI.RenderMethod(AddressOf __Render__control1))
     End Sub
 

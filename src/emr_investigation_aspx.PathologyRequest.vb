@@ -25,7 +25,7 @@ Partial Public Class emr_investigation_aspx
         ctrl.ID = "btnShowPrint"
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "NewButton")
         ctrl.Disabled = True
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "              <img src=""../Img/print.png"" />Print [Alt+P]"))
 
@@ -170,7 +170,7 @@ Partial Public Class emr_investigation_aspx
 
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", "Confirmation")
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: center; padding-top: 3%; padding-bottom: 2%; font-size: 12px; font-weight: bold; display: none;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            "))
 
@@ -223,19 +223,11 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control210(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
 
-        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Add(__BuildControl__control211())
 
-        listItem = __BuildControl__control211()
+        __ctrl.Add(__BuildControl__control212())
 
-        __ctrl.Add(listItem)
-
-        listItem = __BuildControl__control212()
-
-        __ctrl.Add(listItem)
-
-        listItem = __BuildControl__control213()
-
-        __ctrl.Add(listItem)
+        __ctrl.Add(__BuildControl__control213())
 
     End Sub
 
@@ -429,15 +421,9 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control214(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
 
-        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Add(__BuildControl__control215())
 
-        listItem = __BuildControl__control215()
-
-        __ctrl.Add(listItem)
-
-        listItem = __BuildControl__control216()
-
-        __ctrl.Add(listItem)
+        __ctrl.Add(__BuildControl__control216())
 
     End Sub
 
@@ -525,15 +511,9 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control217(ByVal __ctrl As Global.System.Web.UI.WebControls.ListItemCollection)
 
-        Dim listItem As Global.System.Web.UI.WebControls.ListItem
+        __ctrl.Add(__BuildControl__control218())
 
-        listItem = __BuildControl__control218()
-
-        __ctrl.Add(listItem)
-
-        listItem = __BuildControl__control219()
-
-        __ctrl.Add(listItem)
+        __ctrl.Add(__BuildControl__control219())
 
     End Sub
 
@@ -821,123 +801,85 @@ Partial Public Class emr_investigation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Sub __BuildControl__control209(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(17097, 1296, True))
 
-        Dim rbtnlrequesttype1 As Global.System.Web.UI.WebControls.RadioButtonList = Me.__BuildControlrbtnlrequesttype
-
-        parser.AddParsedSubObject(rbtnlrequesttype1)
+        parser.AddParsedSubObject(Me.__BuildControlrbtnlrequesttype)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(18393, 431, True))
 
-        Dim txtSpecimen1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtSpecimen
-
-        parser.AddParsedSubObject(txtSpecimen1)
+        parser.AddParsedSubObject(Me.__BuildControltxtSpecimen)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(18824, 430, True))
 
-        Dim txtDiagnosis1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtDiagnosis
-
-        parser.AddParsedSubObject(txtDiagnosis1)
+        parser.AddParsedSubObject(Me.__BuildControltxtDiagnosis)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19254, 428, True))
 
-        Dim txtClinicaldetail1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtClinicaldetail
-
-        parser.AddParsedSubObject(txtClinicaldetail1)
+        parser.AddParsedSubObject(Me.__BuildControltxtClinicaldetail)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(19682, 433, True))
 
-        Dim txtRadioFindings1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtRadioFindings
-
-        parser.AddParsedSubObject(txtRadioFindings1)
+        parser.AddParsedSubObject(Me.__BuildControltxtRadioFindings)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20115, 433, True))
 
-        Dim txtPreoperative1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtPreoperative
-
-        parser.AddParsedSubObject(txtPreoperative1)
+        parser.AddParsedSubObject(Me.__BuildControltxtPreoperative)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20548, 444, True))
 
-        Dim rbtnlPrevBiopsy1 As Global.System.Web.UI.WebControls.RadioButtonList = Me.__BuildControlrbtnlPrevBiopsy
-
-        parser.AddParsedSubObject(rbtnlPrevBiopsy1)
+        parser.AddParsedSubObject(Me.__BuildControlrbtnlPrevBiopsy)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(20992, 514, True))
 
-        Dim txtPrevBiopsy1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtPrevBiopsy
-
-        parser.AddParsedSubObject(txtPrevBiopsy1)
+        parser.AddParsedSubObject(Me.__BuildControltxtPrevBiopsy)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(21506, 494, True))
 
-        Dim rbtnlbiopsy1 As Global.System.Web.UI.WebControls.RadioButtonList = Me.__BuildControlrbtnlbiopsy
-
-        parser.AddParsedSubObject(rbtnlbiopsy1)
+        parser.AddParsedSubObject(Me.__BuildControlrbtnlbiopsy)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(22000, 512, True))
 
-        Dim txtBiopsyDetails1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtBiopsyDetails
-
-        parser.AddParsedSubObject(txtBiopsyDetails1)
+        parser.AddParsedSubObject(Me.__BuildControltxtBiopsyDetails)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(22512, 522, True))
 
-        Dim txtHaematology1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtHaematology
-
-        parser.AddParsedSubObject(txtHaematology1)
+        parser.AddParsedSubObject(Me.__BuildControltxtHaematology)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23034, 418, True))
 
-        Dim txtothers1 As Global.System.Web.UI.HtmlControls.HtmlTextArea = Me.__BuildControltxtothers
-
-        parser.AddParsedSubObject(txtothers1)
+        parser.AddParsedSubObject(Me.__BuildControltxtothers)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23452, 425, True))
 
-        Dim txtDatetime1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControltxtDatetime
-
-        parser.AddParsedSubObject(txtDatetime1)
+        parser.AddParsedSubObject(Me.__BuildControltxtDatetime)
 
         parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(23877, 410, True))
 
-        Dim btnaddTemplate1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnaddTemplate
-
-        parser.AddParsedSubObject(btnaddTemplate1)
+        parser.AddParsedSubObject(Me.__BuildControlbtnaddTemplate)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    <div id=""divFooter"" class=""LGBorder"" style=""background-color: #f1f1" & _
                 "f1; padding: 13px; text-align: right; bottom: 1px; width: 100%; position: absolu" & _
                 "te;box-sizing: border-box;"">" & vbCrLf & "                        "))
 
-        Dim btnSavePathRequest1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnSavePathRequest
-
-        parser.AddParsedSubObject(btnSavePathRequest1)
+        parser.AddParsedSubObject(Me.__BuildControlbtnSavePathRequest)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
-        Dim hidProcedureCode1 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidProcedureCode
-
-        parser.AddParsedSubObject(hidProcedureCode1)
+        parser.AddParsedSubObject(Me.__BuildControlhidProcedureCode)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
-        Dim hidSerailNo1 As Global.System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControlhidSerailNo
-
-        parser.AddParsedSubObject(hidSerailNo1)
+        parser.AddParsedSubObject(Me.__BuildControlhidSerailNo)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                        "))
 
-        Dim btnCloseRequest1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnCloseRequest
-
-        parser.AddParsedSubObject(btnCloseRequest1)
+        parser.AddParsedSubObject(Me.__BuildControlbtnCloseRequest)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                    "))
 
-        Dim btnDSUser1 As Global.System.Web.UI.HtmlControls.HtmlInputButton = Me.__BuildControlbtnDSUser
-
-        parser.AddParsedSubObject(btnDSUser1)
+        parser.AddParsedSubObject(Me.__BuildControlbtnDSUser)
 
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                    " & vbCrLf & "                "))
 
@@ -1034,20 +976,16 @@ Partial Public Class emr_investigation_aspx
         CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20%; text-align: left;" & vbCrLf & "            padd" & _
     "ing-top: 3%; padding-bottom: 2%; font-size: 12px; font-weight: bold; display: non" & _
     "e;z-index: 101;")
-        Dim __parser As System.Web.UI.IParserAccessor = CType(ctrl, System.Web.UI.IParserAccessor)
+        Dim __parser As System.Web.UI.IParserAccessor = ctrl
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "            <div>" & vbCrLf & "            Template Descript" & _
     "ion<br />" & vbCrLf & "            "))
 
-        Dim txttemplateDesc1 As Global.System.Web.UI.HtmlControls.HtmlInputText = Me.__BuildControltxttemplateDesc
-
-        __parser.AddParsedSubObject(txttemplateDesc1)
+        __parser.AddParsedSubObject(Me.__BuildControltxttemplateDesc)
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("  " & vbCrLf & "                <br /><br />" & vbCrLf & "                "))
 
-        Dim chkPrivateTemplate1 As Global.System.Web.UI.HtmlControls.HtmlInputCheckBox = Me.__BuildControlchkPrivateTemplate
-
-        __parser.AddParsedSubObject(chkPrivateTemplate1)
+        __parser.AddParsedSubObject(Me.__BuildControlchkPrivateTemplate)
 
         __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("<label for=""chkPrivateTemplate"" style=""margin-left:4px;cursor:pointer;font-we" & _
                 "ight:normal;"">Private Template</label>             " & vbCrLf & "            </div>" & vbCrLf & "        "))

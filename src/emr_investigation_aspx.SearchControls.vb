@@ -149,18 +149,12 @@ Partial Public Class emr_investigation_aspx
         ' Items are added in display order: All, Laboratory, Radiology, Treatment, Investigative,
         ' Template. The values are not in that order (0, 1, 2, 4, 3, 7), so code keyed on the
         ' value must not assume value equals index.
-        Dim itemAll As ListItem = __BuildControl__control5()
-        __ctrl.Add(itemAll)
-        Dim itemLaboratory As ListItem = __BuildControl__control6()
-        __ctrl.Add(itemLaboratory)
-        Dim itemRadiology As ListItem = __BuildControl__control7()
-        __ctrl.Add(itemRadiology)
-        Dim itemTreatment As ListItem = __BuildControl__control8()
-        __ctrl.Add(itemTreatment)
-        Dim itemInvestigative As ListItem = __BuildControl__control9()
-        __ctrl.Add(itemInvestigative)
-        Dim itemTemplate As ListItem = __BuildControl__control10()
-        __ctrl.Add(itemTemplate)
+        __ctrl.Add(__BuildControl__control5())
+        __ctrl.Add(__BuildControl__control6())
+        __ctrl.Add(__BuildControl__control7())
+        __ctrl.Add(__BuildControl__control8())
+        __ctrl.Add(__BuildControl__control9())
+        __ctrl.Add(__BuildControl__control10())
     End Sub
 
     <DebuggerNonUserCode()>

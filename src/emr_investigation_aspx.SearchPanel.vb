@@ -397,9 +397,8 @@ Partial Public Class emr_investigation_aspx
     Public Sub __DataBinding__control72(ByVal sender As Object, ByVal e As Global.System.EventArgs)
         Dim container As Global.System.Web.UI.IDataItemContainer
         Dim target As Global.System.Web.UI.HtmlControls.HtmlInputHidden = CType(sender, Global.System.Web.UI.HtmlControls.HtmlInputHidden)
-        container = CType(CObj(target.BindingContainer), Global.System.Web.UI.IDataItemContainer)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Global.System.Convert.ToString(dataItem("Scheme"), Global.System.Globalization.CultureInfo.CurrentCulture)
+        container = CType(target.BindingContainer, Global.System.Web.UI.IDataItemContainer)
+        target.Value = Global.System.Convert.ToString(container.DataItem("Scheme"), Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
@@ -415,9 +414,8 @@ Partial Public Class emr_investigation_aspx
     Public Sub __DataBinding__control73(ByVal sender As Object, ByVal e As Global.System.EventArgs)
         Dim container As Global.System.Web.UI.IDataItemContainer
         Dim target As Global.System.Web.UI.HtmlControls.HtmlInputHidden = CType(sender, Global.System.Web.UI.HtmlControls.HtmlInputHidden)
-        container = CType(CObj(target.BindingContainer), Global.System.Web.UI.IDataItemContainer)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Global.System.Convert.ToString(dataItem("ApprovalRequired"), Global.System.Globalization.CultureInfo.CurrentCulture)
+        container = CType(target.BindingContainer, Global.System.Web.UI.IDataItemContainer)
+        target.Value = Global.System.Convert.ToString(container.DataItem("ApprovalRequired"), Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
@@ -433,9 +431,8 @@ Partial Public Class emr_investigation_aspx
     Public Sub __DataBinding__control74(ByVal sender As Object, ByVal e As Global.System.EventArgs)
         Dim container As Global.System.Web.UI.IDataItemContainer
         Dim target As Global.System.Web.UI.HtmlControls.HtmlInputHidden = CType(sender, Global.System.Web.UI.HtmlControls.HtmlInputHidden)
-        container = CType(CObj(target.BindingContainer), Global.System.Web.UI.IDataItemContainer)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Global.System.Convert.ToString(dataItem("OutletCode"), Global.System.Globalization.CultureInfo.CurrentCulture)
+        container = CType(target.BindingContainer, Global.System.Web.UI.IDataItemContainer)
+        target.Value = Global.System.Convert.ToString(container.DataItem("OutletCode"), Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
@@ -451,9 +448,8 @@ Partial Public Class emr_investigation_aspx
     Public Sub __DataBinding__control75(ByVal sender As Object, ByVal e As Global.System.EventArgs)
         Dim container As Global.System.Web.UI.IDataItemContainer
         Dim target As Global.System.Web.UI.HtmlControls.HtmlInputHidden = CType(sender, Global.System.Web.UI.HtmlControls.HtmlInputHidden)
-        container = CType(CObj(target.BindingContainer), Global.System.Web.UI.IDataItemContainer)
-        Dim dataItem As Object = container.DataItem
-        target.Value = Global.System.Convert.ToString(dataItem("ApprovalStatus"), Global.System.Globalization.CultureInfo.CurrentCulture)
+        container = CType(target.BindingContainer, Global.System.Web.UI.IDataItemContainer)
+        target.Value = Global.System.Convert.ToString(container.DataItem("ApprovalStatus"), Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _

@@ -47,20 +47,12 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control35(ByVal __ctrl As Control)
-            Dim descriptionDiv As HtmlGenericControl
-            Dim descriptionLiteral As DataBoundLiteralControl
-            Dim addButton As ImageButton
-            Dim suggestionLiteral As DataBoundLiteralControl
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            descriptionDiv = __BuildControl__control36()
-            parser.AddParsedSubObject(descriptionDiv)
-            descriptionLiteral = __BuildControl__control38()
-            parser.AddParsedSubObject(descriptionLiteral)
-            addButton = __BuildControl__control39()
-            parser.AddParsedSubObject(addButton)
-            suggestionLiteral = __BuildControl__control40()
-            parser.AddParsedSubObject(suggestionLiteral)
+            parser.AddParsedSubObject(__BuildControl__control36())
+            parser.AddParsedSubObject(__BuildControl__control38())
+            parser.AddParsedSubObject(__BuildControl__control39())
+            parser.AddParsedSubObject(__BuildControl__control40())
         End Sub
 
         <DebuggerNonUserCode()>
@@ -95,11 +87,9 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control43(ByVal __ctrl As Control)
-            Dim checkBox As HtmlInputCheckBox
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            checkBox = __BuildControl__control44()
-            parser.AddParsedSubObject(checkBox)
+            parser.AddParsedSubObject(__BuildControl__control44())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
         End Sub
 
@@ -153,9 +143,8 @@ Namespace ASP
             div.TemplateControl = Me
             div.ID = "lblduration"
             CType(div, IAttributeAccessor).SetAttribute("style", "width: 98%; text-align: right;")
-            Dim literal As DataBoundLiteralControl = __BuildControl__control50()
             Dim parser As IParserAccessor = div
-            parser.AddParsedSubObject(literal)
+            parser.AddParsedSubObject(__BuildControl__control50())
             Return div
         End Function
 
@@ -241,27 +230,19 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control48(ByVal __ctrl As Control)
-            Dim durationDiv As HtmlGenericControl
-            Dim durationHidden, testDurationHidden, taxAmountHidden, taxPerHidden, cessPerHidden As HtmlInputHidden
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            durationDiv = __BuildControl__control49()
-            parser.AddParsedSubObject(durationDiv)
+            parser.AddParsedSubObject(__BuildControl__control49())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            durationHidden = __BuildControl__control51()
-            parser.AddParsedSubObject(durationHidden)
+            parser.AddParsedSubObject(__BuildControl__control51())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            testDurationHidden = __BuildControl__control52()
-            parser.AddParsedSubObject(testDurationHidden)
+            parser.AddParsedSubObject(__BuildControl__control52())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        " & vbCrLf & "                                                        "))
-            taxAmountHidden = __BuildControl__control53()
-            parser.AddParsedSubObject(taxAmountHidden)
+            parser.AddParsedSubObject(__BuildControl__control53())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                         "))
-            taxPerHidden = __BuildControl__control54()
-            parser.AddParsedSubObject(taxPerHidden)
+            parser.AddParsedSubObject(__BuildControl__control54())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            cessPerHidden = __BuildControl__control55()
-            parser.AddParsedSubObject(cessPerHidden)
+            parser.AddParsedSubObject(__BuildControl__control55())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
         End Sub
 
@@ -294,24 +275,15 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control15(ByVal __ctrl As DataControlFieldCollection)
-            Dim selectField As TemplateField = __BuildControl__control16()
-            __ctrl.Add(selectField)
-            Dim codeField As TemplateField = __BuildControl__control31()
-            __ctrl.Add(codeField)
-            Dim descriptionField As TemplateField = __BuildControl__control34()
-            __ctrl.Add(descriptionField)
-            Dim descriptionBoundField As BoundField = __BuildControl__control41()
-            __ctrl.Add(descriptionBoundField)
-            Dim checkField As TemplateField = __BuildControl__control42()
-            __ctrl.Add(checkField)
-            Dim cptField As BoundField = __BuildControl__control45()
-            __ctrl.Add(cptField)
-            Dim outletField As BoundField = __BuildControl__control46()
-            __ctrl.Add(outletField)
-            Dim durationField As TemplateField = __BuildControl__control47()
-            __ctrl.Add(durationField)
-            Dim rateField As BoundField = __BuildControl__control56()
-            __ctrl.Add(rateField)
+            __ctrl.Add(__BuildControl__control16())
+            __ctrl.Add(__BuildControl__control31())
+            __ctrl.Add(__BuildControl__control34())
+            __ctrl.Add(__BuildControl__control41())
+            __ctrl.Add(__BuildControl__control42())
+            __ctrl.Add(__BuildControl__control45())
+            __ctrl.Add(__BuildControl__control46())
+            __ctrl.Add(__BuildControl__control47())
+            __ctrl.Add(__BuildControl__control56())
         End Sub
 
         <DebuggerNonUserCode()>

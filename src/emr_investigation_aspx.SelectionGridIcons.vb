@@ -178,43 +178,31 @@ Namespace ASP
             ' The order of AddParsedSubObject calls is the order the pieces render in the cell.
             ' The literal comes first, then the hidden fields with whitespace literals between
             ' them.
-            Dim literal As DataBoundLiteralControl = Me.__BuildControl__control19()
-            Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
-            parser.AddParsedSubObject(literal)
-            Dim control20 As HtmlInputHidden = Me.__BuildControl__control20()
-            parser.AddParsedSubObject(control20)
+            Dim parser As IParserAccessor = ctrl
+            parser.AddParsedSubObject(Me.__BuildControl__control19())
+            parser.AddParsedSubObject(Me.__BuildControl__control20())
             ' These LiteralControls hold only line breaks and indentation, so removing them
             ' changes the markup but not the values.
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control21 As HtmlInputHidden = Me.__BuildControl__control21()
-            parser.AddParsedSubObject(control21)
+            parser.AddParsedSubObject(Me.__BuildControl__control21())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control22 As HtmlInputHidden = Me.__BuildControl__control22()
-            parser.AddParsedSubObject(control22)
+            parser.AddParsedSubObject(Me.__BuildControl__control22())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control23 As HtmlInputHidden = Me.__BuildControl__control23()
-            parser.AddParsedSubObject(control23)
+            parser.AddParsedSubObject(Me.__BuildControl__control23())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        " & vbCrLf & "                                                        "))
-            Dim control24 As HtmlInputHidden = Me.__BuildControl__control24()
-            parser.AddParsedSubObject(control24)
+            parser.AddParsedSubObject(Me.__BuildControl__control24())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control25 As HtmlInputHidden = Me.__BuildControl__control25()
-            parser.AddParsedSubObject(control25)
+            parser.AddParsedSubObject(Me.__BuildControl__control25())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        " & vbCrLf & "                                                         "))
-            Dim control26 As HtmlInputHidden = Me.__BuildControl__control26()
-            parser.AddParsedSubObject(control26)
+            parser.AddParsedSubObject(Me.__BuildControl__control26())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                         "))
-            Dim control27 As HtmlInputHidden = Me.__BuildControl__control27()
-            parser.AddParsedSubObject(control27)
+            parser.AddParsedSubObject(Me.__BuildControl__control27())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control28 As HtmlInputHidden = Me.__BuildControl__control28()
-            parser.AddParsedSubObject(control28)
+            parser.AddParsedSubObject(Me.__BuildControl__control28())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control29 As HtmlInputHidden = Me.__BuildControl__control29()
-            parser.AddParsedSubObject(control29)
+            parser.AddParsedSubObject(Me.__BuildControl__control29())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                        "))
-            Dim control30 As HtmlInputHidden = Me.__BuildControl__control30()
-            parser.AddParsedSubObject(control30)
+            parser.AddParsedSubObject(Me.__BuildControl__control30())
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    "))
         End Sub
 
@@ -227,10 +215,9 @@ Namespace ASP
             field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control18), Nothing)
             field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
             field.HeaderText = ""
-            Dim itemStyle As TableItemStyle = field.ItemStyle
             ' The column is fixed at 150 pixels. The same width is used for the approval column
             ' below.
-            itemStyle.Width = New Unit(150.0, UnitType.Pixel)
+            field.ItemStyle.Width = New Unit(150.0, UnitType.Pixel)
             Return field
         End Function
 
@@ -262,9 +249,8 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Sub __BuildControl__control32(ByVal ctrl As Control)
-            Dim literal As DataBoundLiteralControl = Me.__BuildControl__control33()
-            Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
-            parser.AddParsedSubObject(literal)
+            Dim parser As IParserAccessor = ctrl
+            parser.AddParsedSubObject(Me.__BuildControl__control33())
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -273,8 +259,7 @@ Namespace ASP
             field.ItemTemplate = New CompiledBindableTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control32), Nothing)
             field.HeaderStyle.HorizontalAlign = HorizontalAlign.Left
             field.HeaderText = ""
-            Dim itemStyle As TableItemStyle = field.ItemStyle
-            itemStyle.Width = New Unit(150.0, UnitType.Pixel)
+            field.ItemStyle.Width = New Unit(150.0, UnitType.Pixel)
             Return field
         End Function
 
@@ -305,9 +290,8 @@ Namespace ASP
             CType(div, IAttributeAccessor).SetAttribute("style", "text-overflow: ellipsis; overflow: hidden; float: left;width:80%;height:15px;")
             div.ID = "divItem"
             CType(div, IAttributeAccessor).SetAttribute("class", "ClsDescription")
-            Dim literal As DataBoundLiteralControl = Me.__BuildControl__control37()
-            Dim parser As IParserAccessor = CType(div, IParserAccessor)
-            parser.AddParsedSubObject(literal)
+            Dim parser As IParserAccessor = div
+            parser.AddParsedSubObject(Me.__BuildControl__control37())
             Return div
         End Function
 
