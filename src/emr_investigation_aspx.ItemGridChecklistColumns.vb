@@ -72,9 +72,8 @@ Namespace ASP
             Dim dataItemContainer As IDataItemContainer
             Dim target As ImageButton = CType(sender, ImageButton)
             dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
-            ' IIf evaluates both branches before choosing, so a DBNull REPORTTYPE is swapped for
-            ' "X" first. That makes a null hide the button instead of failing the comparison. Only
-            ' the value "H" shows the pathology request button.
+            ' A DBNull REPORTTYPE is swapped for "X" first, so a null hides the button instead of
+            ' failing the comparison. Only the value "H" shows the pathology request button.
             target.Visible = CBool(IIf(IIf(Not IsDBNull(dataItemContainer.DataItem("REPORTTYPE")), dataItemContainer.DataItem("REPORTTYPE"), "X") = "H", True, False))
             ' CommandArgument packs two keys as "PdCode;ItemSlno", for example "1024;2". The row
             ' command handler has to split on ";" in this order. Changing the separator or the

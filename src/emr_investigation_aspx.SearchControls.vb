@@ -19,7 +19,6 @@ Partial Public Class emr_investigation_aspx
         ' application.
         If Not __initialized Then
             __stringResource = Me.ReadStringResource()
-            ' In VB the bound is the upper index, so New String(1) holds two entries, 0 and 1.
             Dim dependencies As String() = New String(1) {}
             dependencies(0) = "~/EMR/Investigation.aspx"
             dependencies(1) = "~/EMR/Investigation.aspx.vb"
